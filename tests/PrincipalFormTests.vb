@@ -12,4 +12,22 @@ Public Class PrincipalFormTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub VerificarFillsNameAndSerial()
+        Using Form As New PrincipalForm
+            Form.Show()
+            Form.VerificarButton.PerformClick()
+            Assert.Equal(Environment.MachineName, Form.NmComputadorTextBox.Text)
+            Assert.Matches("^\d+$", Form.NoSerieHDTextBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SerialOfCurrentDriveAndOfMissingDrive()
+        Using Form As New PrincipalForm
+            Assert.Equal(Form.ObterNumeroDoSerieHd("C"), Form.ObterNumeroDoSerieHd(""))
+            Assert.Equal("-1", Form.ObterNumeroDoSerieHd("/pasta/que/nao/existe"))
+        End Using
+    End Sub
+
 End Class
